@@ -892,7 +892,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Third fixity slot of node 13, mfixed(39), gated on node 13 like the other two.
     ''' </summary>
-    Private Sub CheckBox84_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox84_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox84.CheckedChanged
         If x(1, 13) >= 0 Then
             If CheckBox84.Checked = True Then
                 mfixed(39) = 1

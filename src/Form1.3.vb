@@ -20,7 +20,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub CheckBox83_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox83_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox83.CheckedChanged
         If x(1, 14) >= 0 Then
             If CheckBox83.Checked Then
                 mfixed(42) = 1
@@ -143,7 +143,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub CheckBox82_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox82_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox82.CheckedChanged
         If x(1, 15) >= 0 Then
             If CheckBox82.Checked Then
                 mfixed(45) = 1
@@ -244,7 +244,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub CheckBox81_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox81_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox81.CheckedChanged
         If x(1, 16) >= 0 Then
             If CheckBox81.Checked Then
                 mfixed(48) = 1
@@ -340,7 +340,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub CheckBox80_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox80_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox80.CheckedChanged
         If x(1, 17) >= 0 Then
             If CheckBox80.Checked Then
                 mfixed(51) = 1
@@ -433,7 +433,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub CheckBox79_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox79_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox79.CheckedChanged
         If x(1, 18) >= 0 Then
             If CheckBox79.Checked Then
                 mfixed(54) = 1
@@ -526,7 +526,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub CheckBox78_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox78_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox78.CheckedChanged
         If x(1, 19) >= 0 Then
             If CheckBox78.Checked Then
                 mfixed(57) = 1
@@ -619,7 +619,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub CheckBox77_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox77_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox77.CheckedChanged
         If x(1, 20) >= 0 Then
             If CheckBox77.Checked Then
                 mfixed(60) = 1
@@ -712,7 +712,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub CheckBox76_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox76_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox76.CheckedChanged
         If x(1, 21) >= 0 Then
             If CheckBox76.Checked Then
                 mfixed(63) = 1
@@ -805,7 +805,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub CheckBox75_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox75_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox75.CheckedChanged
         If x(1, 22) >= 0 Then
             If CheckBox75.Checked Then
                 mfixed(66) = 1
@@ -898,7 +898,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub CheckBox74_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox74_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox74.CheckedChanged
         If x(1, 23) >= 0 Then
             If CheckBox74.Checked Then
                 mfixed(69) = 1

@@ -41,7 +41,7 @@ Partial Public Class Form1
             Exit Sub
         End If
     End Sub
-    Private Sub CheckBox73_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CheckBox73_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox73.CheckedChanged
         If x(1, 24) >= 0 Then
             If CheckBox73.Checked = True Then
                 mfixed(72) = 1
@@ -154,7 +154,7 @@ Partial Public Class Form1
             Exit Sub
         End If
     End Sub
-    Private Sub CheckBox72_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CheckBox72_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox72.CheckedChanged
         If x(1, 25) >= 0 Then
             If CheckBox72.Checked = True Then
                 mfixed(75) = 1
@@ -242,7 +242,7 @@ Partial Public Class Form1
             Exit Sub
         End If
     End Sub
-    Private Sub CheckBox71_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CheckBox71_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox71.CheckedChanged
         If x(1, 26) >= 0 Then
             If CheckBox71.Checked = True Then
                 mfixed(78) = 1
@@ -329,7 +329,7 @@ Partial Public Class Form1
             Exit Sub
         End If
     End Sub
-    Private Sub CheckBox70_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CheckBox70_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox70.CheckedChanged
         If x(1, 27) >= 0 Then
             If CheckBox70.Checked = True Then
                 mfixed(81) = 1
@@ -412,7 +412,7 @@ Partial Public Class Form1
             Exit Sub
         End If
     End Sub
-    Private Sub CheckBox69_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CheckBox69_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox69.CheckedChanged
         If x(1, 28) >= 0 Then
             If CheckBox69.Checked = True Then
                 mfixed(84) = 1

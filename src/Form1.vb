@@ -455,7 +455,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub CheckBox68_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) 'rotation restrained? (NO.1)
+    Private Sub CheckBox68_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox68.CheckedChanged 'rotation restrained? (NO.1)
 
         If x(1, 1) >= 0.0 Then
             If CheckBox68.Checked Then

@@ -31,7 +31,14 @@ Partial Public Class Form3
     Friend WithEvents TextBox306 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox307 As System.Windows.Forms.TextBox
 
-    Private Sub Form3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    Private Sub Form3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The window opens 90 pixels above and 100 pixels to the right of Form1's top-left corner.
         Me.Top = Form1.Top - 90
         Me.Left = Form1.Left + 100
