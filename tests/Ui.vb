@@ -1,5 +1,8 @@
 Imports System.Reflection
 
+' The tests share the program's default forms and its module state, so they run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' What the tests share: the program's own default forms, driven as a user drives them.
 ''' </summary>
@@ -12,6 +15,16 @@ Module Ui
         main.Button3.PerformClick()
         Application.DoEvents()
         Return main
+    End Function
+
+    ' Analyzes a cantilever of 4 m fixed at node 1 with 10 kN down at its tip; returns Form2.
+    Function Cantilever() As Form2
+        Dim main As Form1 = Fresh()
+        TypeNode(main, 1, "0", "0", fixes:="xzt")
+        TypeNode(main, 2, "4", "0", pz:="10")
+        TypeMember(1, "1", "2")
+        main.Button1.PerformClick()
+        Return Frame_P.My.MyProject.Forms.Form2
     End Function
 
     ' Hands the next modal window (a file dialog or a message box) to answer once it is open.
@@ -52,6 +65,19 @@ Module Ui
             Threading.Thread.Sleep(20)
         Next
     End Sub
+
+    ' The lowest row of what control draws that holds a colour (-1 for none), e.g. Lowest(picture, Color.Blue).
+    Function Lowest(c As Control, colour As Drawing.Color) As Integer
+        Using image As New Drawing.Bitmap(c.Width, c.Height)
+            c.DrawToBitmap(image, New Drawing.Rectangle(0, 0, c.Width, c.Height))
+            For pz As Integer = c.Height - 1 To 0 Step -1
+                For px As Integer = 0 To c.Width - 1
+                    If image.GetPixel(px, pz).ToArgb() = colour.ToArgb() Then Return pz
+                Next
+            Next
+        End Using
+        Return -1
+    End Function
 
     ' Types a node row of Form1: X, Z, x-load, z-load and the x, z and theta restraints.
     Sub TypeNode(main As Form1, n As Integer, xs As String, zs As String, Optional px As String = "0", Optional pz As String = "0",
