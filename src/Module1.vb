@@ -182,6 +182,7 @@ Module Module1
     Private Sub memberlocal(ByVal x0() As Double, ByVal y0() As Double, ByVal Re As Double, ByVal Area As Double, ByVal SecI As Double, ByVal gd As Double,
                             ByVal kl(,) As Double, ByVal fl() As Double, ByRef c As Double, ByRef s As Double)
         Dim L, ea, ei As Double
+        Dim i, j As Integer
 
         L = Math.Sqrt((y0(1) - x0(1)) ^ 2 + (y0(2) - x0(2)) ^ 2)
         c = (y0(1) - x0(1)) / L
@@ -193,8 +194,8 @@ Module Module1
         kl(2, 2) = 12 * ei : kl(2, 3) = 6 * L * ei : kl(2, 5) = -12 * ei : kl(2, 6) = 6 * L * ei
         kl(3, 3) = 4 * L * L * ei : kl(3, 5) = -6 * L * ei : kl(3, 6) = 2 * L * L * ei
         kl(5, 5) = 12 * ei : kl(5, 6) = -6 * L * ei : kl(6, 6) = 4 * L * L * ei
-        For i As Integer = 2 To 6
-            For j As Integer = 1 To i - 1
+        For i = 2 To 6
+            For j = 1 To i - 1
                 kl(i, j) = kl(j, i)
             Next j
         Next i
@@ -205,18 +206,19 @@ Module Module1
     ' Member m's stiffness kg and equivalent nodal loads fg in global x, z and theta.
     Private Sub memberglobal(ByVal m As Integer, ByVal kg(,) As Double, ByVal fg() As Double)
         Dim x0(2), y0(2), kl(6, 6), fl(6), tr(6, 6), c, s As Double
+        Dim i, j, k, l As Integer
 
         x0(1) = x(1, nbar(1, m)) : x0(2) = x(2, nbar(1, m))
         y0(1) = x(1, nbar(2, m)) : y0(2) = x(2, nbar(2, m))
         memberlocal(x0, y0, Re(m), Area(m), SecI(m), gdist(m), kl, fl, c, s)
         turn(c, s, tr)
-        For i As Integer = 1 To 6
+        For i = 1 To 6
             fg(i) = 0
-            For j As Integer = 1 To 6
+            For j = 1 To 6
                 fg(i) = fg(i) + tr(j, i) * fl(j)
                 kg(i, j) = 0
-                For k As Integer = 1 To 6
-                    For l As Integer = 1 To 6
+                For k = 1 To 6
+                    For l = 1 To 6
                         kg(i, j) = kg(i, j) + tr(k, i) * kl(k, l) * tr(l, j)
                     Next l
                 Next k
@@ -226,8 +228,10 @@ Module Module1
 
     ' tr turns global (x, z, theta) at both ends into the member's (u, w, theta).
     Private Sub turn(ByVal c As Double, ByVal s As Double, ByVal tr(,) As Double)
+        Dim i As Integer
+
         Array.Clear(tr, 0, tr.Length)
-        For i As Integer = 0 To 3 Step 3
+        For i = 0 To 3 Step 3
             tr(i + 1, i + 1) = c : tr(i + 1, i + 2) = s
             tr(i + 2, i + 1) = -s : tr(i + 2, i + 2) = c
             tr(i + 3, i + 3) = 1
