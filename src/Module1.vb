@@ -177,11 +177,12 @@ Module Module1
 
     ' Member m in its own axes: u along it from the start node, w across it (Z for a member
     ' along +X) and theta = dw/du, with c and s its direction cosines to X and Z.
-    ' kl is its stiffness without E0 and fl the equivalent nodal loads of its distributed load
-    ' gd, which acts in global +Z per metre of its length.
+    ' kl is its stiffness without E0, fl the equivalent nodal loads of its distributed load gd,
+    ' which acts in global +Z per metre of its length, and tr turns global (x, z, theta) at both
+    ' ends into its (u, w, theta).
     Private Sub memberlocal(ByVal x0() As Double, ByVal y0() As Double, ByVal Re As Double, ByVal Area As Double, ByVal SecI As Double, ByVal gd As Double,
-                            ByVal kl(,) As Double, ByVal fl() As Double, ByRef c As Double, ByRef s As Double)
-        Dim L, ea, ei As Double
+                            ByVal kl(,) As Double, ByVal fl() As Double, ByVal tr(,) As Double)
+        Dim L, c, s, ea, ei As Double
         Dim i, j As Integer
 
         L = Math.Sqrt((y0(1) - x0(1)) ^ 2 + (y0(2) - x0(2)) ^ 2)
@@ -201,17 +202,22 @@ Module Module1
         Next i
         fl(1) = gd * s * L / 2 : fl(2) = gd * c * L / 2 : fl(3) = gd * c * L * L / 12
         fl(4) = fl(1) : fl(5) = fl(2) : fl(6) = -fl(3)
+        Array.Clear(tr, 0, tr.Length)
+        For i = 0 To 3 Step 3
+            tr(i + 1, i + 1) = c : tr(i + 1, i + 2) = s
+            tr(i + 2, i + 1) = -s : tr(i + 2, i + 2) = c
+            tr(i + 3, i + 3) = 1
+        Next i
     End Sub
 
     ' Member m's stiffness kg and equivalent nodal loads fg in global x, z and theta.
     Private Sub memberglobal(ByVal m As Integer, ByVal kg(,) As Double, ByVal fg() As Double)
-        Dim x0(2), y0(2), kl(6, 6), fl(6), tr(6, 6), c, s As Double
+        Dim x0(2), y0(2), kl(6, 6), fl(6), tr(6, 6) As Double
         Dim i, j, k, l As Integer
 
         x0(1) = x(1, nbar(1, m)) : x0(2) = x(2, nbar(1, m))
         y0(1) = x(1, nbar(2, m)) : y0(2) = x(2, nbar(2, m))
-        memberlocal(x0, y0, Re(m), Area(m), SecI(m), gdist(m), kl, fl, c, s)
-        turn(c, s, tr)
+        memberlocal(x0, y0, Re(m), Area(m), SecI(m), gdist(m), kl, fl, tr)
         For i = 1 To 6
             fg(i) = 0
             For j = 1 To 6
@@ -226,18 +232,6 @@ Module Module1
         Next i
     End Sub
 
-    ' tr turns global (x, z, theta) at both ends into the member's (u, w, theta).
-    Private Sub turn(ByVal c As Double, ByVal s As Double, ByVal tr(,) As Double)
-        Dim i As Integer
-
-        Array.Clear(tr, 0, tr.Length)
-        For i = 0 To 3 Step 3
-            tr(i + 1, i + 1) = c : tr(i + 1, i + 2) = s
-            tr(i + 2, i + 1) = -s : tr(i + 2, i + 2) = c
-            tr(i + 3, i + 3) = 1
-        Next i
-    End Sub
-
     ''' <summary>
     ''' Member m's end forces in its own axes: Q(1) to Q(3) axial force, shear force and bending
     ''' moment at its start node n1, Q(4) to Q(6) at its end node n2. They are its stiffness times
@@ -246,11 +240,10 @@ Module Module1
     ''' </summary>
     Public Sub tendon(ByVal x0() As Double, ByVal y0() As Double, ByVal Re As Double, ByVal Area As Double, ByVal SecI As Double,
                       ByVal Qe() As Double, ByVal m As Integer, ByVal n1 As Integer, ByVal n2 As Integer, ByVal Q() As Double, ByVal gd As Double)
-        Dim kl(6, 6), fl(6), tr(6, 6), d(6), c, s As Double
+        Dim kl(6, 6), fl(6), tr(6, 6), d(6) As Double
         Dim i, j As Integer
 
-        memberlocal(x0, y0, Re, Area, SecI, gd, kl, fl, c, s)
-        turn(c, s, tr)
+        memberlocal(x0, y0, Re, Area, SecI, gd, kl, fl, tr)
         For i = 1 To 6
             d(i) = 0
             For j = 1 To 6
