@@ -8,8 +8,8 @@ Public Class Form4
             "moment of inertia and distributed load (kN/m). A start node of 0 or less removes the last." + Chr(13) + Chr(10) + Chr(13) + Chr(10) +
             "Analyze solves the frame and shows displacements, member forces and reactions." + Chr(13) + Chr(10) +
             "Shift + Analyze previews the members." + Chr(13) + Chr(10) +
-            "Load and Save read and write a .dat file; a .dat file can also be dropped on the main window." + Chr(13) + Chr(10) +
-            "Data Clear empties both windows." + Chr(13) + Chr(10) +
+            "Load and Save read and write a .dat file; a .dat file can also be dropped on the main" + Chr(13) + Chr(10) +
+            "window. Data Clear empties both windows." + Chr(13) + Chr(10) +
             "Quit writes the model to last-$$$.dat in the last folder used and ends."
     End Sub
 

@@ -23,4 +23,18 @@ Public Class StartTests
         Assert.True(Lowest(main, Drawing.Color.Blue) >= 0)
     End Sub
 
+    ' Under the README's font setting the windows keep their designed sizes and every button
+    ' of Form1 and of the results window shows its caption.
+    <Fact>
+    Public Sub WindowsKeepTheirLayoutAndCaptions()
+        Dim results As Form2 = Cantilever()
+        Dim main As Form1 = Frame_P.My.MyProject.Forms.Form1
+        Assert.Equal(New Drawing.Size(945, 523), main.ClientSize)
+        Assert.Equal(New Drawing.Size(910, 495), results.ClientSize)
+        For Each b As Button In main.Controls.OfType(Of Button)().Concat(main.GroupBox1.Controls.OfType(Of Button)()).Concat(results.Controls.OfType(Of Button)())
+            Assert.True(ShowsCaption(b), b.Text)
+        Next
+        results.Close()
+    End Sub
+
 End Class

@@ -79,6 +79,23 @@ Module Ui
         Return -1
     End Function
 
+    ' Whether a button paints its caption: it draws otherwise than with no caption.
+    Function ShowsCaption(b As Button) As Boolean
+        Dim caption As String = b.Text
+        Using shown As New Drawing.Bitmap(b.Width, b.Height), blank As New Drawing.Bitmap(b.Width, b.Height)
+            b.DrawToBitmap(shown, New Drawing.Rectangle(0, 0, b.Width, b.Height))
+            b.Text = ""
+            b.DrawToBitmap(blank, New Drawing.Rectangle(0, 0, b.Width, b.Height))
+            b.Text = caption
+            For px As Integer = 0 To b.Width - 1
+                For pz As Integer = 0 To b.Height - 1
+                    If shown.GetPixel(px, pz) <> blank.GetPixel(px, pz) Then Return True
+                Next
+            Next
+        End Using
+        Return False
+    End Function
+
     ' Types a node row of Form1: X, Z, x-load, z-load and the x, z and theta restraints.
     Sub TypeNode(main As Form1, n As Integer, xs As String, zs As String, Optional px As String = "0", Optional pz As String = "0",
                  Optional fixes As String = "")

@@ -6,6 +6,7 @@ Public Class WindowTests
         main.Button6.PerformClick()
         Assert.StartsWith(main.Text, Frame_P.My.MyProject.Forms.Form4.Label1.Text)
         Assert.Contains("last-$$$.dat", Frame_P.My.MyProject.Forms.Form4.Label1.Text)
+        Assert.True(Frame_P.My.MyProject.Forms.Form4.ClientRectangle.Contains(Frame_P.My.MyProject.Forms.Form4.Label1.Bounds))
         Frame_P.My.MyProject.Forms.Form4.Close()
         main.Button6.PerformClick()
         Assert.True(Frame_P.My.MyProject.Forms.Form4.Visible)
