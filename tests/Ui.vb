@@ -68,8 +68,7 @@ Module Ui
 
     ' The lowest row of what control draws that holds a colour (-1 for none), e.g. Lowest(picture, Color.Blue).
     Function Lowest(c As Control, colour As Drawing.Color) As Integer
-        Using image As New Drawing.Bitmap(c.Width, c.Height)
-            c.DrawToBitmap(image, New Drawing.Rectangle(0, 0, c.Width, c.Height))
+        Using image As Drawing.Bitmap = Drawn(c)
             For pz As Integer = c.Height - 1 To 0 Step -1
                 For px As Integer = 0 To c.Width - 1
                     If image.GetPixel(px, pz).ToArgb() = colour.ToArgb() Then Return pz
@@ -82,18 +81,24 @@ Module Ui
     ' Whether a button paints its caption: it draws otherwise than with no caption.
     Function ShowsCaption(b As Button) As Boolean
         Dim caption As String = b.Text
-        Using shown As New Drawing.Bitmap(b.Width, b.Height), blank As New Drawing.Bitmap(b.Width, b.Height)
-            b.DrawToBitmap(shown, New Drawing.Rectangle(0, 0, b.Width, b.Height))
+        Using shown As Drawing.Bitmap = Drawn(b)
             b.Text = ""
-            b.DrawToBitmap(blank, New Drawing.Rectangle(0, 0, b.Width, b.Height))
-            b.Text = caption
-            For px As Integer = 0 To b.Width - 1
-                For pz As Integer = 0 To b.Height - 1
-                    If shown.GetPixel(px, pz) <> blank.GetPixel(px, pz) Then Return True
+            Using blank As Drawing.Bitmap = Drawn(b)
+                b.Text = caption
+                For px As Integer = 0 To b.Width - 1
+                    For pz As Integer = 0 To b.Height - 1
+                        If shown.GetPixel(px, pz) <> blank.GetPixel(px, pz) Then Return True
+                    Next
                 Next
-            Next
+            End Using
         End Using
         Return False
+    End Function
+
+    ' What control c draws, as a bitmap of its size.
+    Function Drawn(c As Control) As Drawing.Bitmap
+        Drawn = New Drawing.Bitmap(c.Width, c.Height)
+        c.DrawToBitmap(Drawn, New Drawing.Rectangle(0, 0, c.Width, c.Height))
     End Function
 
     ' Types a node row of Form1: X, Z, x-load, z-load and the x, z and theta restraints.
