@@ -202,6 +202,7 @@ Partial Public Class Form1
         e.Graphics.DrawLine(Pen1, 30, 80, 90, 20)    ' Draw beam
         e.Graphics.DrawLine(Pen1, 90, 80, 90, 20)    ' Draw column
         e.Graphics.DrawLine(Pen1, 30, 20, 150, 20)    ' Draw beam
+        Pen1.Dispose()
 
     End Sub
 
@@ -279,33 +280,33 @@ Partial Public Class Form1
 
         For loopa2 = 1 To node
             bartext = objReader.ReadLine
-            ' Val skips the blank after each comma and always reads '.' as the decimal point. A
-            ' line with no comma gives intloc 0, and Strings.Left then raises an exception for a
-            ' negative length.
-            intloc = InStr(bartext, ",")
+            ' Val skips the blank after each comma and always reads '.' as the decimal point. The
+            ' comma added to each search lets a line with no comma, or a missing line, read as its
+            ' first value with 0 for the rest.
+            intloc = InStr(bartext & ",", ",")
             x(1, loopa2) = CDbl(Val(Strings.Left(bartext, intloc - 1)))
             x(2, loopa2) = CDbl(Val(Mid(bartext, intloc + 1)))
         Next loopa2
 
         For loopa2 = 1 To 3 * node
             bartext = objReader.ReadLine
-            intloc = InStr(bartext, ",")
+            intloc = InStr(bartext & ",", ",")
             mfixed(loopa2) = CInt(Val(Strings.Left(bartext, intloc - 1)))
             force(loopa2) = CDbl(Val(Mid(bartext, intloc + 1)))
         Next loopa2
 
         For loopa2 = 1 To nel
             bartext = objReader.ReadLine
-            intloc = InStr(bartext, ",")
+            intloc = InStr(bartext & ",", ",")
             nbar(1, loopa2) = CInt(Val(Strings.Left(bartext, intloc - 1)))
             bartext = Mid(bartext, intloc + 1)
-            intloc = InStr(bartext, ",")
+            intloc = InStr(bartext & ",", ",")
             nbar(2, loopa2) = CInt(Val(Strings.Left(bartext, intloc - 1)))
             bartext = Mid(bartext, intloc + 1)
-            intloc = InStr(bartext, ",")
+            intloc = InStr(bartext & ",", ",")
             Re(loopa2) = CDbl(Val(Strings.Left(bartext, intloc - 1)))
             bartext = Mid(bartext, intloc + 1)
-            intloc = InStr(bartext, ",")
+            intloc = InStr(bartext & ",", ",")
             Area(loopa2) = CDbl(Val(Strings.Left(bartext, intloc - 1)))
             bartext = Mid(bartext, intloc + 1)
             SecI(loopa2) = CDbl(Val(bartext))
