@@ -27,7 +27,7 @@ Partial Public Class Form1
     Friend WithEvents CheckBox72 As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBox73 As System.Windows.Forms.CheckBox
 
-#Region "Spans"
+#Region "Nodes 24 to 28"
 
     Private Sub CheckBox47_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox47.CheckedChanged
         If x(1, 24) >= 0 Then
