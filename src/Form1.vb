@@ -22,8 +22,7 @@ Partial Public Class Form1
         TextBox114.Text = CStr(node)
         Form3.TextBox256.Text = CStr(nel)
 
-        ' 4·atan(1) = π.
-        PI = 4 * Math.Atan(1.0R)
+        PI = Math.PI
         ' Programpath starts as the working directory. Loading or saving a file moves it to that
         ' file's folder, and Button2 writes there.
         Programpath = System.IO.Directory.GetCurrentDirectory() 'settings of End() and OK!
