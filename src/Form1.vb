@@ -275,7 +275,7 @@ Partial Public Class Form1
 
         node = CInt(Val(objReader.ReadLine))
         nel = CInt(Val(objReader.ReadLine))
-        ee = CDbl(Val(objReader.ReadLine))
+        ee = Val(objReader.ReadLine)
 
         For loopa2 = 1 To node
             bartext = objReader.ReadLine
@@ -283,15 +283,15 @@ Partial Public Class Form1
             ' comma added to each search lets a line with no comma, or a missing line, read as its
             ' first value with 0 for the rest.
             intloc = InStr(bartext & ",", ",")
-            x(1, loopa2) = CDbl(Val(Strings.Left(bartext, intloc - 1)))
-            x(2, loopa2) = CDbl(Val(Mid(bartext, intloc + 1)))
+            x(1, loopa2) = Val(Strings.Left(bartext, intloc - 1))
+            x(2, loopa2) = Val(Mid(bartext, intloc + 1))
         Next loopa2
 
         For loopa2 = 1 To 3 * node
             bartext = objReader.ReadLine
             intloc = InStr(bartext & ",", ",")
             mfixed(loopa2) = CInt(Val(Strings.Left(bartext, intloc - 1)))
-            force(loopa2) = CDbl(Val(Mid(bartext, intloc + 1)))
+            force(loopa2) = Val(Mid(bartext, intloc + 1))
         Next loopa2
 
         For loopa2 = 1 To nel
@@ -303,16 +303,16 @@ Partial Public Class Form1
             nbar(2, loopa2) = CInt(Val(Strings.Left(bartext, intloc - 1)))
             bartext = Mid(bartext, intloc + 1)
             intloc = InStr(bartext & ",", ",")
-            Re(loopa2) = CDbl(Val(Strings.Left(bartext, intloc - 1)))
+            Re(loopa2) = Val(Strings.Left(bartext, intloc - 1))
             bartext = Mid(bartext, intloc + 1)
             intloc = InStr(bartext & ",", ",")
-            Area(loopa2) = CDbl(Val(Strings.Left(bartext, intloc - 1)))
+            Area(loopa2) = Val(Strings.Left(bartext, intloc - 1))
             bartext = Mid(bartext, intloc + 1)
-            SecI(loopa2) = CDbl(Val(bartext))
+            SecI(loopa2) = Val(bartext)
         Next loopa2
 
         For loopa2 = 1 To nel
-            gdist(loopa2) = CDbl(Val(objReader.ReadLine))
+            gdist(loopa2) = Val(objReader.ReadLine)
         Next loopa2
 
         ' Close the file. 
@@ -382,7 +382,7 @@ Partial Public Class Form1
         ' E must be positive. Val gives 0 for empty or non-numeric text, so clearing the box or
         ' typing "-" puts the previous ee straight back.
         If Val(TextBox1.Text) > 0.0 Then
-            ee = CDbl(Val(TextBox1.Text))
+            ee = Val(TextBox1.Text)
         Else
             TextBox1.Text = CStr(ee)
         End If
@@ -395,7 +395,7 @@ Partial Public Class Form1
         ' Node 1's X must not be negative, and a negative entry reverts to the stored value. An
         ' empty box reads as 0 and is accepted.
         If Val(TextBox5.Text) >= 0.0 Then
-            x(1, 1) = CDbl(Val(TextBox5.Text))
+            x(1, 1) = Val(TextBox5.Text)
         Else
             TextBox5.Text = CStr(CSng(x(1, 1)))
         End If
@@ -406,7 +406,7 @@ Partial Public Class Form1
     Private Sub TextBox4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox4.TextChanged 'input node Z coord. (NO.1)
 
         If x(1, 1) >= 0.0 Then
-            x(2, 1) = CDbl(Val(TextBox4.Text))
+            x(2, 1) = Val(TextBox4.Text)
         End If
 
     End Sub
@@ -417,7 +417,7 @@ Partial Public Class Form1
     Private Sub TextBox3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox3.TextChanged 'input x-direction force (NO.1)
 
         If x(1, 1) >= 0.0 Then
-            force(1) = CDbl(Val(TextBox3.Text))
+            force(1) = Val(TextBox3.Text)
         End If
 
     End Sub
@@ -425,7 +425,7 @@ Partial Public Class Form1
     Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox2.TextChanged 'input z-direction force (NO.1)
 
         If x(1, 1) >= 0.0 Then
-            force(2) = CDbl(Val(TextBox2.Text))
+            force(2) = Val(TextBox2.Text)
         End If
 
     End Sub
@@ -477,7 +477,7 @@ Partial Public Class Form1
 
         If x(1, 1) >= 0.0 Then
             If Val(TextBox9.Text) >= 0.0 Then
-                x(1, 2) = CDbl(Val(TextBox9.Text))
+                x(1, 2) = Val(TextBox9.Text)
                 If node < 2 Then
                     node = 2
                 End If
@@ -501,7 +501,7 @@ Partial Public Class Form1
         ' For an unused node (negative X), edits to Z and to the loads are undone by writing the
         ' stored value back into the box.
         If x(1, 2) >= 0.0 Then
-            x(2, 2) = CDbl(Val(TextBox8.Text))
+            x(2, 2) = Val(TextBox8.Text)
         Else
             TextBox8.Text = CStr(x(2, 2))
         End If
@@ -511,7 +511,7 @@ Partial Public Class Form1
     Private Sub TextBox7_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox7.TextChanged 'input x-direction force (NO.2)
 
         If x(1, 2) >= 0.0 Then
-            force(4) = CDbl(Val(TextBox7.Text))
+            force(4) = Val(TextBox7.Text)
         Else
             TextBox7.Text = CStr(force(4))
         End If
@@ -521,7 +521,7 @@ Partial Public Class Form1
     Private Sub TextBox6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox6.TextChanged 'input z-direction force (NO.2)
 
         If x(1, 2) >= 0.0 Then
-            force(5) = CDbl(Val(TextBox6.Text))
+            force(5) = Val(TextBox6.Text)
         Else
             TextBox6.Text = CStr(force(5))
         End If
@@ -580,7 +580,7 @@ Partial Public Class Form1
 
         If x(1, 2) >= 0.0 Then
             If Val(TextBox13.Text) >= 0.0 Then
-                x(1, 3) = CDbl(Val(TextBox13.Text))
+                x(1, 3) = Val(TextBox13.Text)
                 If node < 3 Then
                     node = 3
                 End If
@@ -602,7 +602,7 @@ Partial Public Class Form1
     Private Sub TextBox12_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox12.TextChanged 'input node Z coord. (NO.3)
 
         If x(1, 3) >= 0.0 Then
-            x(2, 3) = CDbl(Val(TextBox12.Text))
+            x(2, 3) = Val(TextBox12.Text)
         Else
             TextBox12.Text = CStr(x(2, 3))
         End If
@@ -612,7 +612,7 @@ Partial Public Class Form1
     Private Sub TextBox11_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox11.TextChanged 'input x-direction force (NO.3)
 
         If x(1, 3) >= 0.0 Then
-            force(7) = CDbl(Val(TextBox11.Text))
+            force(7) = Val(TextBox11.Text)
         Else
             TextBox11.Text = CStr(force(7))
         End If
@@ -622,7 +622,7 @@ Partial Public Class Form1
     Private Sub TextBox10_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox10.TextChanged 'input z-direction force (NO.3)
 
         If x(1, 3) >= 0.0 Then
-            force(8) = CDbl(Val(TextBox10.Text))
+            force(8) = Val(TextBox10.Text)
         Else
             TextBox10.Text = CStr(force(8))
         End If
@@ -678,7 +678,7 @@ Partial Public Class Form1
 
         If x(1, 3) >= 0.0 Then
             If Val(TextBox17.Text) >= 0.0 Then
-                x(1, 4) = CDbl(Val(TextBox17.Text))
+                x(1, 4) = Val(TextBox17.Text)
                 If node < 4 Then
                     node = 4
                 End If
@@ -700,7 +700,7 @@ Partial Public Class Form1
     Private Sub TextBox16_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox16.TextChanged 'input node Z coord. (NO.4)
 
         If x(1, 4) >= 0.0 Then
-            x(2, 4) = CDbl(Val(TextBox16.Text))
+            x(2, 4) = Val(TextBox16.Text)
         Else
             TextBox16.Text = CStr(x(2, 4))
         End If
@@ -710,7 +710,7 @@ Partial Public Class Form1
     Private Sub TextBox15_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox15.TextChanged 'input x-direction force (NO.4)
 
         If x(1, 4) >= 0.0 Then
-            force(10) = CDbl(Val(TextBox15.Text))
+            force(10) = Val(TextBox15.Text)
         Else
             TextBox15.Text = CStr(force(10))
         End If
@@ -720,7 +720,7 @@ Partial Public Class Form1
     Private Sub TextBox14_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox14.TextChanged 'input z-direction force (NO.4)
 
         If x(1, 4) >= 0.0 Then
-            force(11) = CDbl(Val(TextBox14.Text))
+            force(11) = Val(TextBox14.Text)
         Else
             TextBox14.Text = CStr(force(11))
         End If
