@@ -3,7 +3,6 @@ Option Explicit On
 Partial Public Class Form3
     Inherits System.Windows.Forms.Form
 #Disable Warning BC42105 ' Function doesn't return a value on all code paths
-#Disable Warning BC42105 ' Function doesn't return a value on all code paths
 	''' <summary>
 	''' Start node of member 42. A positive value defines the member and raises the member count
 	''' nel. Zero, a negative value, an empty box or text Val cannot read goes to Exitel42 instead.
