@@ -87,7 +87,7 @@ Partial Public Class Form1
             x0(2) = x(2, nbar(1, loop1))
             y0(1) = x(1, nbar(2, loop1)) 'distribute X and Z coordinates of the second node to 2x1 matrix
             y0(2) = x(2, nbar(2, loop1))
-            Call tendon(x0, y0, Re(loop1), Area(loop1), SecI(loop1), Qe, loop1, nbar(1, loop1), nbar(2, loop1), Q, gdist(loop1)) 'calculate the Axical force, shear and bending moment for each member
+            Call memberforces(x0, y0, Re(loop1), Area(loop1), SecI(loop1), Qe, loop1, nbar(1, loop1), nbar(2, loop1), Q, gdist(loop1)) 'calculate the Axical force, shear and bending moment for each member
             For j4 = 1 To 6
                 Res(j4, loop1) = Q(j4) 'set internal frames
             Next j4

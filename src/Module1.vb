@@ -238,7 +238,7 @@ Module Module1
     ''' its end displacements Qe (global, as f holds them) less the equivalent nodal loads of gd.
     ''' The member's line is appended to Form2.TextBox1.
     ''' </summary>
-    Public Sub tendon(ByVal x0() As Double, ByVal y0() As Double, ByVal Re As Double, ByVal Area As Double, ByVal SecI As Double,
+    Public Sub memberforces(ByVal x0() As Double, ByVal y0() As Double, ByVal Re As Double, ByVal Area As Double, ByVal SecI As Double,
                       ByVal Qe() As Double, ByVal m As Integer, ByVal n1 As Integer, ByVal n2 As Integer, ByVal Q() As Double, ByVal gd As Double)
         Dim kl(6, 6), fl(6), tr(6, 6), d(6) As Double
         Dim i, j As Integer
