@@ -68,14 +68,14 @@ Partial Public Class Form1
             j5 = 3 * loop1 - 2 'the values of x,z,theta are saved in node sequent
             ' Only the displayed value is divided by ee. The member forces and reactions below use
             ' f as it is.
-            Form2.TextBox1.AppendText(Chr(13) + Chr(10) + " Node# " + CStr(loop1) + ": x: " + CStr(ccsng(f(j5) / ee)) + _
+            Form2.TextBox1.AppendText(vbCrLf + " Node# " + CStr(loop1) + ": x: " + CStr(ccsng(f(j5) / ee)) + _
             ", z: " + CStr(ccsng(f(j5 + 1) / ee)) + ", θ: " + CStr(ccsng(f(j5 + 2) / ee)))
         Next loop1
 
         'displace internal frames
         tposstress = Form2.TextBox1.Text.Length + 4 'set stress positon end
 
-        Form2.TextBox1.AppendText(Chr(13) + Chr(10) + Chr(13) + Chr(10) + "Axial and Shear Forces (kN) and Bending Moments (kN m):")
+        Form2.TextBox1.AppendText(vbCrLf + vbCrLf + "Axial and Shear Forces (kN) and Bending Moments (kN m):")
         For loop1 = 1 To nel
             ' nbar(1,·) is the start node and nbar(2,·) the end node, filling Qe(1..3) and
             ' Qe(4..6). Example: a member from node 3 to node 1 takes f(7..9), then f(1..3).
@@ -100,7 +100,7 @@ Partial Public Class Form1
         tposforce = Form2.TextBox1.Text.Length + 4 'set force positon end
 
         'displace reactions
-        Form2.TextBox1.AppendText(Chr(13) + Chr(10) + Chr(13) + Chr(10) + "Reaction (Applied) Forces (kN) and Moments (kN m):") 'set stress positon
+        Form2.TextBox1.AppendText(vbCrLf + vbCrLf + "Reaction (Applied) Forces (kN) and Moments (kN m):") 'set stress positon
         ' Each reaction is the row of sr times f, minus fdist, over all nn entries. It needs the f
         ' produced by solveit, so it must stay after that call.
         For loop1 = 1 To nn
@@ -113,12 +113,12 @@ Partial Public Class Form1
 
         For loop1 = 1 To node
             j5 = 3 * loop1 - 2
-            Form2.TextBox1.AppendText(Chr(13) + Chr(10) + " Node# " + CStr(loop1) + ": Fx: " + CStr(ccsng(fr(j5))) + _
+            Form2.TextBox1.AppendText(vbCrLf + " Node# " + CStr(loop1) + ": Fx: " + CStr(ccsng(fr(j5))) + _
               ", Fz: " + CStr(ccsng(fr(j5 + 1))) + ", C: " + CStr(ccsng(fr(j5 + 2))))
         Next loop1
 
         For loop1 = 1 To 50
-            Form2.TextBox1.AppendText(Chr(13) + Chr(10))
+            Form2.TextBox1.AppendText(vbCrLf)
         Next loop1
 
         ' Puts the caret at the start so the window opens at the displacement table.

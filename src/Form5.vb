@@ -1,7 +1,7 @@
 Public Class Form5
 
     Private Sub Form5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Label1.Text = version + Chr(13) + Chr(10) + stardate
+        Label1.Text = version + vbCrLf + stardate
     End Sub
 
 End Class

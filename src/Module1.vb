@@ -256,7 +256,7 @@ Module Module1
                 Q(i) = Q(i) + kl(i, j) * d(j)
             Next j
         Next i
-        Form2.TextBox1.AppendText(Chr(13) + Chr(10) + " Elem# " + CStr(m) + " (" + CStr(n1) + "-" + CStr(n2) + "): N: " + CStr(ccsng(Q(1))) +
+        Form2.TextBox1.AppendText(vbCrLf + " Elem# " + CStr(m) + " (" + CStr(n1) + "-" + CStr(n2) + "): N: " + CStr(ccsng(Q(1))) +
             ", Q: " + CStr(ccsng(Q(2))) + ", M: " + CStr(ccsng(Q(3))) + " / N: " + CStr(ccsng(Q(4))) + ", Q: " + CStr(ccsng(Q(5))) + ", M: " + CStr(ccsng(Q(6))))
     End Sub
 
